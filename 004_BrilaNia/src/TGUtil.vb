@@ -686,12 +686,12 @@ Public Class TGUtil
             aNumber(19) = "Nineteen "
             aNumber(22) = "Twenty "
             aNumber(23) = "Thirty "
-            aNumber(24) = "Fourty "
+            aNumber(24) = "Forty "
             aNumber(25) = "Fifty "
             aNumber(26) = "Sixty "
             aNumber(27) = "Seventy "
             aNumber(28) = "Eighty "
-            aNumber(29) = "Ninty "
+            aNumber(29) = "Ninety "
 
 
             aDecimal(1) = "Hundred "
