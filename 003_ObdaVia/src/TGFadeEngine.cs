@@ -24,6 +24,8 @@ namespace ObdaVia {
       bCloseForm = false;
       iStartOpacityReturn = 0;
       iEndopacityReturn = 100;
+      iEndOpacity = 1f;
+      iStep = 0.01f;
       iSpeed = 1;
       //This call is required by the Component Designer.
       InitializeComponent();

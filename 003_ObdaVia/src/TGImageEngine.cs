@@ -91,6 +91,22 @@ public class TGImageEngine : System.ComponentModel.Component
     }
 
 
+    private void RaiseEffectComplete()
+    {
+        if (EffectCompleteEvent != null)
+        {
+            EffectCompleteEvent();
+        }
+    }
+
+    private void RaiseWatermarkCompleted()
+    {
+        if (WatermarkCompletedEvent != null)
+        {
+            WatermarkCompletedEvent();
+        }
+    }
+
     private int iBlurProgress;
     [System.ComponentModel.Browsable(false)]
     public int BlurProgress
@@ -285,6 +301,7 @@ public class TGImageEngine : System.ComponentModel.Component
             // The edited CurrentImage is returned at the existing zoom factor, not at its own
             // size.
             result = this.Zoom(this.ZoomFactor);
+            RaiseEffectComplete();
         }
         catch (System.Exception)
         {
@@ -320,6 +337,7 @@ public class TGImageEngine : System.ComponentModel.Component
                         graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
                         graph.Dispose();
                         functionReturnValue = Zoom(ZoomFactor);
+                        RaiseEffectComplete();
                     }
                     catch (System.Exception)
                     {
@@ -346,6 +364,7 @@ public class TGImageEngine : System.ComponentModel.Component
                         graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
                         graph.Dispose();
                         functionReturnValue = Zoom(ZoomFactor);
+                        RaiseEffectComplete();
                     }
                     catch (System.Exception)
                     {
@@ -372,6 +391,7 @@ public class TGImageEngine : System.ComponentModel.Component
                         graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
                         graph.Dispose();
                         functionReturnValue = Zoom(ZoomFactor);
+                        RaiseEffectComplete();
                     }
                     catch (System.Exception)
                     {
@@ -393,6 +413,17 @@ public class TGImageEngine : System.ComponentModel.Component
 #endregion
 
 #region Zoom
+/// <summary>
+/// Sets the zoom factor and returns CurrentImage scaled by it as a new Bitmap; CurrentImage itself
+/// keeps its size. A factor that leaves no pixel makes the Bitmap constructor throw.
+/// </summary>
+public Image Zoom(double Value)
+{
+    dblZoomFactor = Value;
+    szImageSize = new Size(Convert.ToInt32(CurrentImage.Width * Value), Convert.ToInt32(CurrentImage.Height * Value));
+    return new Bitmap(CurrentImage, szImageSize);
+}
+
 public Image ZoomIn(double Value)
 {
     // The step is added without any lower or upper bound in this method.
@@ -433,7 +464,7 @@ public Image SetImage(Size ContainerSize)
     }
     else if (checked(CurrentImage.Width * 2) > ContainerSize.Width & checked(CurrentImage.Height * 2) > ContainerSize.Height)
     {
-        functionReturnValue = Zoom(2);
+        functionReturnValue = Zoom(1);
         return functionReturnValue;
     }
     else if (CurrentImage.Width * 1.5 < ContainerSize.Width & checked(CurrentImage.Height * 2) < ContainerSize.Height)
@@ -575,6 +606,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 		gMeasure.TextRenderingHint = TextRenderingHint.SingleBitPerPixelGridFit;
 		gMeasure.DrawString(WatermarkLabel, WatermarkFont, Brushes.Black, 0, 0);
 		CurrentImage = AddWatermark(OrigImage, bTempImage, Location);
+		RaiseWatermarkCompleted();
 		OrigImage = null;
 		bTempImage = null;
 		gMeasure = null;
@@ -596,6 +628,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 		Bitmap OrigImage = new Bitmap(CurrentImage);
 		Bitmap WatermarkImage = new Bitmap(WatermarkImageFileName);
 		CurrentImage = AddWatermark(OrigImage, WatermarkImage, Location);
+		RaiseWatermarkCompleted();
 		OrigImage = null;
 		WatermarkImage = null;
 
