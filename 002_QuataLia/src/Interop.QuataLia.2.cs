@@ -778,4 +778,69 @@ namespace QuataLia
     
     [ComVisibleAttribute(false)]
     public delegate void _DAX_UGEvents_OnVScrollHintEventHandler(int Row);
+    
+    /// <summary>
+    /// The events of _DAX_UGEvents as .NET events, one per method, typed by the delegates above.
+    /// ComEventInterface names the source interface and the provider that connects to it: a
+    /// subscription on a TGUGClass is handed to a _DAX_UGEvents_EventProvider through this mark.
+    /// </summary>
+    [ComEventInterfaceAttribute(typeof(_DAX_UGEvents), typeof(_DAX_UGEvents_EventProvider))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
+    [ComVisibleAttribute(false)]
+    public interface _DAX_UGEvents_Event
+    {
+        event _DAX_UGEvents_OnSetupEventHandler OnSetup;
+        event _DAX_UGEvents_OnSheetSetupEventHandler OnSheetSetup;
+        event _DAX_UGEvents_OnHitBottomEventHandler OnHitBottom;
+        event _DAX_UGEvents_OnCanSizeColEventHandler OnCanSizeCol;
+        event _DAX_UGEvents_OnCanMoveEventHandler OnCanMove;
+        event _DAX_UGEvents_OnCanViewMoveEventHandler OnCanViewMove;
+        event _DAX_UGEvents_OnColSizingEventHandler OnColSizing;
+        event _DAX_UGEvents_OnColSizedEventHandler OnColSized;
+        event _DAX_UGEvents_OnCanSizeRowEventHandler OnCanSizeRow;
+        event _DAX_UGEvents_OnRowSizingEventHandler OnRowSizing;
+        event _DAX_UGEvents_OnRowSizedEventHandler OnRowSized;
+        event _DAX_UGEvents_OnCanSizeTopHeadingEventHandler OnCanSizeTopHeading;
+        event _DAX_UGEvents_OnCanSizeSideHeadingEventHandler OnCanSizeSideHeading;
+        event _DAX_UGEvents_OnTopHdgSizingEventHandler OnTopHdgSizing;
+        event _DAX_UGEvents_OnSideHdgSizingEventHandler OnSideHdgSizing;
+        event _DAX_UGEvents_OnTopHdgSizedEventHandler OnTopHdgSized;
+        event _DAX_UGEvents_OnSideHdgSizedEventHandler OnSideHdgSized;
+        event _DAX_UGEvents_OnColChangeEventHandler OnColChange;
+        event _DAX_UGEvents_OnRowChangeEventHandler OnRowChange;
+        event _DAX_UGEvents_OnCellChangeEventHandler OnCellChange;
+        event _DAX_UGEvents_OnLeftColChangeEventHandler OnLeftColChange;
+        event _DAX_UGEvents_OnTopRowChangeEventHandler OnTopRowChange;
+        event _DAX_UGEvents_OnLClickedEventHandler OnLClicked;
+        event _DAX_UGEvents_OnRClickedEventHandler OnRClicked;
+        event _DAX_UGEvents_OnDClickedEventHandler OnDClicked;
+        event _DAX_UGEvents_OnTHLClickedEventHandler OnTHLClicked;
+        event _DAX_UGEvents_OnTHRClickedEventHandler OnTHRClicked;
+        event _DAX_UGEvents_OnTHDClickedEventHandler OnTHDClicked;
+        event _DAX_UGEvents_OnSHLClickedEventHandler OnSHLClicked;
+        event _DAX_UGEvents_OnSHRClickedEventHandler OnSHRClicked;
+        event _DAX_UGEvents_OnSHDClickedEventHandler OnSHDClicked;
+        event _DAX_UGEvents_OnCBLClickedEventHandler OnCBLClicked;
+        event _DAX_UGEvents_OnCBRClickedEventHandler OnCBRClicked;
+        event _DAX_UGEvents_OnCBDClickedEventHandler OnCBDClicked;
+        event _DAX_UGEvents_OnGetCellEventHandler OnGetCell;
+        event _DAX_UGEvents_OnSetCellEventHandler OnSetCell;
+        event _DAX_UGEvents_OnCellTypeNotifyEventHandler OnCellTypeNotify;
+        event _DAX_UGEvents_OnEditStartEventHandler OnEditStart;
+        event _DAX_UGEvents_OnKeyDownEventHandler OnKeyDown;
+        event _DAX_UGEvents_OnEditContinueEventHandler OnEditContinue;
+        event _DAX_UGEvents_OnMenuCommandEventHandler OnMenuCommand;
+        event _DAX_UGEvents_OnHintEventHandler OnHint;
+        event _DAX_UGEvents_OnTabSelectedEventHandler OnTabSelected;
+        event _DAX_UGEvents_OnCharDownEventHandler OnCharDown;
+        event _DAX_UGEvents_OnEditVerifyEventHandler OnEditVerify;
+        event _DAX_UGEvents_OnEditFinishEventHandler OnEditFinish;
+        event _DAX_UGEvents_OnMenuStartEventHandler OnMenuStart;
+        event _DAX_UGEvents_OnOleDragEnterEventHandler OnOleDragEnter;
+        event _DAX_UGEvents_OnOleDragOverEventHandler OnOleDragOver;
+        event _DAX_UGEvents_OnOleDragDropEventHandler OnOleDragDrop;
+        event _DAX_UGEvents_OnVScrollHintEventHandler OnVScrollHint;
+        event _DAX_UGEvents_OnHScrollHintEventHandler OnHScrollHint;
+        event _DAX_UGEvents_OnMouseMoveEventHandler OnMouseMove;
+    }
 }

@@ -15,6 +15,200 @@ namespace QuataLia {
     public class TGUGClass : _DAX_UG, TGUG, _DAX_UGEvents_Event {
         
         /// <summary>
+        /// The control's properties, on the same DispIds as _DAX_UG.
+        /// </summary>
+        [DispId(1)]
+        public virtual extern string FontName
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+        
+        [DispId(2)]
+        public virtual extern short FontSize
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(3)]
+        public virtual extern bool FontBold
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(4)]
+        public virtual extern bool FontItalic
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(5)]
+        public virtual extern IRowCursor RowSource
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        
+        [DispId(6)]
+        public virtual extern bool OfficeCursors
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(7)]
+        public virtual extern int Rows
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(8)]
+        public virtual extern short Cols
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(9)]
+        public virtual extern int RowCount
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(10)]
+        public virtual extern short ColumnCount
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(11)]
+        public virtual extern int Row
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(12)]
+        public virtual extern short Col
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(13)]
+        public virtual extern bool RowMode
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(14)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint AlternateRowBackColor
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(15)]
+        public virtual extern short EnterBehavior
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(16)]
+        public virtual extern short GradientColHeading
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(17)]
+        public virtual extern short GradientRowHeading
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [DispId(18)]
+        public virtual extern string FormatString
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+        
+        [DispId(19)]
+        public virtual extern string FormatColType
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+        
+        [DispId(-512)]
+        public virtual extern stdole.StdFont Font
+        {
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        
+        /// <summary>
         /// DispIds in this class are bound to the control's dispatch members. Renumbering any entry
         /// calls a different member without any compile error.
         /// </summary>
@@ -902,6 +1096,18 @@ namespace QuataLia {
         public virtual extern bool QuickSetCellType(int Row, short Col, int cellTypeID);
         
         /// <summary>
+        /// Getter and setter share DispId 256 as one indexed property, the text colour of a cell.
+        /// </summary>
+        [DispId(256)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [return: ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint get_CellForeColor(int Row, short Col);
+        
+        [DispId(256)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void set_CellForeColor(int Row, short Col, [ComAliasName("stdole.OLE_COLOR")] uint p2);
+        
+        /// <summary>
         /// get_TextMatrix and set_TextMatrix share DispId 257 as the getter and setter of one
         /// indexed property. Both must keep the same DispId.
         /// </summary>
@@ -1164,5 +1370,63 @@ namespace QuataLia {
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern void AboutBox();
+        
+        /// <summary>
+        /// The events of _DAX_UGEvents_Event. The runtime hands each subscription to a
+        /// _DAX_UGEvents_EventProvider, as that interface's ComEventInterface names it.
+        /// </summary>
+        public virtual extern event _DAX_UGEvents_OnSetupEventHandler OnSetup;
+        public virtual extern event _DAX_UGEvents_OnSheetSetupEventHandler OnSheetSetup;
+        public virtual extern event _DAX_UGEvents_OnHitBottomEventHandler OnHitBottom;
+        public virtual extern event _DAX_UGEvents_OnCanSizeColEventHandler OnCanSizeCol;
+        public virtual extern event _DAX_UGEvents_OnCanMoveEventHandler OnCanMove;
+        public virtual extern event _DAX_UGEvents_OnCanViewMoveEventHandler OnCanViewMove;
+        public virtual extern event _DAX_UGEvents_OnColSizingEventHandler OnColSizing;
+        public virtual extern event _DAX_UGEvents_OnColSizedEventHandler OnColSized;
+        public virtual extern event _DAX_UGEvents_OnCanSizeRowEventHandler OnCanSizeRow;
+        public virtual extern event _DAX_UGEvents_OnRowSizingEventHandler OnRowSizing;
+        public virtual extern event _DAX_UGEvents_OnRowSizedEventHandler OnRowSized;
+        public virtual extern event _DAX_UGEvents_OnCanSizeTopHeadingEventHandler OnCanSizeTopHeading;
+        public virtual extern event _DAX_UGEvents_OnCanSizeSideHeadingEventHandler OnCanSizeSideHeading;
+        public virtual extern event _DAX_UGEvents_OnTopHdgSizingEventHandler OnTopHdgSizing;
+        public virtual extern event _DAX_UGEvents_OnSideHdgSizingEventHandler OnSideHdgSizing;
+        public virtual extern event _DAX_UGEvents_OnTopHdgSizedEventHandler OnTopHdgSized;
+        public virtual extern event _DAX_UGEvents_OnSideHdgSizedEventHandler OnSideHdgSized;
+        public virtual extern event _DAX_UGEvents_OnColChangeEventHandler OnColChange;
+        public virtual extern event _DAX_UGEvents_OnRowChangeEventHandler OnRowChange;
+        public virtual extern event _DAX_UGEvents_OnCellChangeEventHandler OnCellChange;
+        public virtual extern event _DAX_UGEvents_OnLeftColChangeEventHandler OnLeftColChange;
+        public virtual extern event _DAX_UGEvents_OnTopRowChangeEventHandler OnTopRowChange;
+        public virtual extern event _DAX_UGEvents_OnLClickedEventHandler OnLClicked;
+        public virtual extern event _DAX_UGEvents_OnRClickedEventHandler OnRClicked;
+        public virtual extern event _DAX_UGEvents_OnDClickedEventHandler OnDClicked;
+        public virtual extern event _DAX_UGEvents_OnTHLClickedEventHandler OnTHLClicked;
+        public virtual extern event _DAX_UGEvents_OnTHRClickedEventHandler OnTHRClicked;
+        public virtual extern event _DAX_UGEvents_OnTHDClickedEventHandler OnTHDClicked;
+        public virtual extern event _DAX_UGEvents_OnSHLClickedEventHandler OnSHLClicked;
+        public virtual extern event _DAX_UGEvents_OnSHRClickedEventHandler OnSHRClicked;
+        public virtual extern event _DAX_UGEvents_OnSHDClickedEventHandler OnSHDClicked;
+        public virtual extern event _DAX_UGEvents_OnCBLClickedEventHandler OnCBLClicked;
+        public virtual extern event _DAX_UGEvents_OnCBRClickedEventHandler OnCBRClicked;
+        public virtual extern event _DAX_UGEvents_OnCBDClickedEventHandler OnCBDClicked;
+        public virtual extern event _DAX_UGEvents_OnGetCellEventHandler OnGetCell;
+        public virtual extern event _DAX_UGEvents_OnSetCellEventHandler OnSetCell;
+        public virtual extern event _DAX_UGEvents_OnCellTypeNotifyEventHandler OnCellTypeNotify;
+        public virtual extern event _DAX_UGEvents_OnEditStartEventHandler OnEditStart;
+        public virtual extern event _DAX_UGEvents_OnKeyDownEventHandler OnKeyDown;
+        public virtual extern event _DAX_UGEvents_OnEditContinueEventHandler OnEditContinue;
+        public virtual extern event _DAX_UGEvents_OnMenuCommandEventHandler OnMenuCommand;
+        public virtual extern event _DAX_UGEvents_OnHintEventHandler OnHint;
+        public virtual extern event _DAX_UGEvents_OnTabSelectedEventHandler OnTabSelected;
+        public virtual extern event _DAX_UGEvents_OnCharDownEventHandler OnCharDown;
+        public virtual extern event _DAX_UGEvents_OnEditVerifyEventHandler OnEditVerify;
+        public virtual extern event _DAX_UGEvents_OnEditFinishEventHandler OnEditFinish;
+        public virtual extern event _DAX_UGEvents_OnMenuStartEventHandler OnMenuStart;
+        public virtual extern event _DAX_UGEvents_OnOleDragEnterEventHandler OnOleDragEnter;
+        public virtual extern event _DAX_UGEvents_OnOleDragOverEventHandler OnOleDragOver;
+        public virtual extern event _DAX_UGEvents_OnOleDragDropEventHandler OnOleDragDrop;
+        public virtual extern event _DAX_UGEvents_OnVScrollHintEventHandler OnVScrollHint;
+        public virtual extern event _DAX_UGEvents_OnHScrollHintEventHandler OnHScrollHint;
+        public virtual extern event _DAX_UGEvents_OnMouseMoveEventHandler OnMouseMove;
     }
 }
