@@ -58,7 +58,7 @@ namespace QuataLia.Tests {
 			_DAX_UGEvents_Event events = ProviderFor(grid);
 			int setups = 0;
 			events.OnSetup += () => setups++;
-			events.OnColSizing += (short col, ref short width) => width = (short)(width + col);
+			events.OnColSizing += (short col, ref short size) => size = (short)(size + col);
 			Assert.Equal(2, grid.Point.Sinks.Count);
 
 			grid.Point.Raise(sink => sink.OnSetup());

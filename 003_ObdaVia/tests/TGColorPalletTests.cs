@@ -5,7 +5,7 @@ using Xunit;
 namespace ObdaVia.Tests {
 	public class TGColorPalletTests {
 		class ClickedPallet : TGColorPallet {
-			public void Click(int x, int y) {
+			public void ClickAt(int x, int y) {
 				OnMouseDown(new MouseEventArgs(MouseButtons.Left, 1, x, y, 0));
 			}
 		}
@@ -16,13 +16,13 @@ namespace ObdaVia.Tests {
 			int raised = 0;
 			pallet.ColorSelected += () => raised++;
 			// Row 8, column 3 is #3366CC at index 87.
-			pallet.Click(2 * 24 + 2 + 5, 7 * 16 + 2 + 5);
+			pallet.ClickAt(2 * 24 + 2 + 5, 7 * 16 + 2 + 5);
 			Assert.Equal(1, raised);
 			Assert.Equal(87, pallet.SelectedNumber);
 			Assert.Equal("#3366CC", pallet.SelectedName);
 			Assert.Equal(Color.FromArgb(0x33, 0x66, 0xCC).ToArgb(), pallet.SelectedColor.ToArgb());
 			// The gap between two columns selects nothing.
-			pallet.Click(24, 7 * 16 + 2 + 5);
+			pallet.ClickAt(24, 7 * 16 + 2 + 5);
 			Assert.Equal(1, raised);
 			Assert.Equal(87, pallet.SelectedNumber);
 		}
