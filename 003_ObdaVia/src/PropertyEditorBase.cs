@@ -13,6 +13,7 @@ namespace ObdaVia {
 	public abstract class PropertyEditorBase : UITypeEditor {
 
 		private IWindowsFormsEditorService editorService;
+		private Control editControl;
 
 		protected abstract Control GetEditControl(string PropertyName, object CurrentValue);
 
@@ -29,14 +30,18 @@ namespace ObdaVia {
 				return value;
 			}
 			string propertyName = context == null || context.PropertyDescriptor == null ? null : context.PropertyDescriptor.Name;
-			Control editControl = GetEditControl(propertyName, value);
+			editControl = GetEditControl(propertyName, value);
 			// Returns once the drop-down is closed, by CloseDropDownWindow or by the user leaving it.
 			editorService.DropDownControl(editControl);
 			return GetEditedValue(editControl, propertyName, value);
 		}
 
+		/// <summary>
+		/// A drop-down that is not on screen yet is left alone: Mono reports the edit control hidden
+		/// while it is still being placed in the drop-down's window.
+		/// </summary>
 		protected void CloseDropDownWindow() {
-			if (editorService != null) {
+			if (editorService != null && (editControl.Parent == null || editControl.Parent.Visible)) {
 				editorService.CloseDropDown();
 			}
 		}

@@ -71,6 +71,22 @@ namespace ObdaVia.Tests {
 		}
 
 		[Fact]
+		public void PlacingTheBarInAWindowNotYetShownDoesNotCloseTheDropDown() {
+			using (Form dropDown = new Form()) {
+				GridService grid = new GridService();
+				grid.User = control => {
+					// As Mono's grid does: the bar reports itself hidden inside the unshown window.
+					dropDown.Controls.Add(control);
+					Assert.False(grid.Closed);
+					dropDown.Show();
+					Press(control, Keys.Enter);
+				};
+				Assert.Equal(40, EditorOf("StartOpacity").EditValue(null, grid, 40));
+				Assert.True(grid.Closed);
+			}
+		}
+
+		[Fact]
 		public void AlphaEditorTakesValuesUpTo175OrKeepsTheOldOne() {
 			alphabarPropertyEditor editor = new alphabarPropertyEditor();
 			GridService grid = new GridService {
