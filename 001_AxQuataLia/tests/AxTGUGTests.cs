@@ -44,11 +44,13 @@ namespace AxQuataLia.Tests {
 		class Recorder {
 			public object Sender;
 			public object Args;
+			public readonly System.Collections.Generic.Dictionary<string, object> Received = new System.Collections.Generic.Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
 			public void Record(object sender, object e) {
 				Sender = sender;
 				Args = e;
-				foreach (FieldInfo field in e.GetType().GetFields()) {
+				foreach (FieldInfo field in e.GetType().GetFields(BindingFlags.Public | BindingFlags.Instance)) {
 					object value = field.GetValue(e);
+					Received[field.Name] = value;
 					if (value is bool) field.SetValue(e, !(bool)value);
 					if (value is short) field.SetValue(e, (short)((short)value + 1000));
 				}
@@ -81,9 +83,9 @@ namespace AxQuataLia.Tests {
 						// The handler's change comes back to the grid.
 						Assert.Equal(field.GetValue(recorder.Args), args[i]);
 						Assert.NotEqual(sent[i], args[i]);
-					} else if (!(sent[i] is bool) && !(sent[i] is short)) {
-						Assert.Equal(sent[i], field.GetValue(recorder.Args));
 					}
+					// Every argument reaches the handler as it was sent.
+					Assert.Equal(sent[i], recorder.Received[parameters[i].Name]);
 				}
 			}
 		}
