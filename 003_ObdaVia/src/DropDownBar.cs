@@ -24,12 +24,18 @@ namespace ObdaVia {
 			label.TextAlign = ContentAlignment.MiddleRight;
 			bar.ValueChanged += (sender, e) => label.Text = bar.Value.ToString() + unit;
 			bar.MouseUp += (sender, e) => Hide();
+			// Mono's property grid hands keys straight to the slider, without ProcessCmdKey.
+			bar.KeyDown += (sender, e) => e.Handled = EndEdit(e.KeyData);
 			Controls.Add(bar);
 			Controls.Add(label);
 			Size = new Size(220, 45);
 		}
 
 		protected override bool ProcessCmdKey(ref Message msg, Keys keyData) {
+			return EndEdit(keyData) || base.ProcessCmdKey(ref msg, keyData);
+		}
+
+		bool EndEdit(Keys keyData) {
 			if (keyData == Keys.Escape) {
 				IsCanceled = true;
 			}
@@ -37,7 +43,7 @@ namespace ObdaVia {
 				Hide();
 				return true;
 			}
-			return base.ProcessCmdKey(ref msg, keyData);
+			return false;
 		}
 	}
 

@@ -2,6 +2,7 @@ using System;
 using System.ComponentModel;
 using System.Drawing;
 using System.Drawing.Design;
+using System.Reflection;
 using System.Windows.Forms;
 using System.Windows.Forms.Design;
 using Xunit;
@@ -33,6 +34,14 @@ namespace ObdaVia.Tests {
 			control.PreProcessMessage(ref message);
 		}
 
+		/// <summary>
+		/// As Mono's property grid delivers a key: straight to the focused slider's window procedure.
+		/// </summary>
+		static void PressOnSlider(TrackBar slider, Keys key) {
+			object[] message = { Message.Create(slider.Handle, 0x100, (IntPtr)key, IntPtr.Zero) };
+			typeof(Control).GetMethod("WndProc", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(slider, message);
+		}
+
 		static UITypeEditor EditorOf(string property) {
 			return (UITypeEditor)TypeDescriptor.GetProperties(typeof(TGFadeEngine))[property].GetEditor(typeof(UITypeEditor));
 		}
@@ -50,7 +59,7 @@ namespace ObdaVia.Tests {
 					Assert.Equal("40%", bar.lbl1.Text);
 					bar.tb1.Value = 70;
 					shown = bar.lbl1.Text;
-					Press(bar, Keys.Enter);
+					PressOnSlider(bar.tb1, Keys.Enter);
 				}
 			};
 			Assert.Equal(70, editor.EditValue(null, grid, 40));
@@ -62,8 +71,9 @@ namespace ObdaVia.Tests {
 		public void OpacityEditorKeepsTheOldValueWhenCanceled() {
 			GridService grid = new GridService {
 				User = control => {
-					((IntegerBar)control).tb1.Value = 90;
-					Press(control, Keys.Escape);
+					IntegerBar bar = (IntegerBar)control;
+					bar.tb1.Value = 90;
+					PressOnSlider(bar.tb1, Keys.Escape);
 				}
 			};
 			Assert.Equal(40, EditorOf("EndOpacity").EditValue(null, grid, 40));
