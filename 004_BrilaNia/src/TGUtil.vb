@@ -416,9 +416,8 @@ Public Class TGUtil
         RoundMe = lTempNumber / lMultipler
     End Function
     Public Shared Function RoundUp(ByVal pNumber As Double, ByVal pDigit As Integer) As Double
-        'Purpose: Rounds Number to nearest whole number.
+        'Purpose: Rounds Number up, away from zero, to the next whole number.
 
-        Dim lNumberOfLeadingZeros As Double = 0
         Dim lMultipler As Double = 0
         Dim lTempNumber As Double = 0
         Dim lTextNumber As String = ""
@@ -429,12 +428,10 @@ Public Class TGUtil
         lMultipler = 10 ^ pDigit
 
         If pNumber < 0 Then
-            lNumberOfLeadingZeros = (-0.9 / lMultipler)
+            lTempNumber = Math.Floor(pNumber * lMultipler)
         Else
-            lNumberOfLeadingZeros = (0.9 / lMultipler)
+            lTempNumber = Math.Ceiling(pNumber * lMultipler)
         End If
-
-        lTempNumber = (pNumber + lNumberOfLeadingZeros) * lMultipler
 
         'Chop off decimal points by converting the
         'number to string and back using Val()
@@ -820,7 +817,7 @@ Public Class TGUtil
 
             Return Convert.ToBase64String(ms.ToArray)
         Catch ex As Exception
-            Return ""
+            Throw
         End Try
     End Function
 
@@ -850,7 +847,7 @@ Public Class TGUtil
 
     Public Shared Function MD5Hash(ByVal strToHash As String) As String
         Dim md5Obj As New Security.Cryptography.MD5CryptoServiceProvider
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
 
         bytesToHash = md5Obj.ComputeHash(bytesToHash)
 
@@ -868,7 +865,7 @@ Public Class TGUtil
 
     Public Shared Function SHA1Hash(ByVal strToHash As String) As String
         Dim sha1Obj As New Security.Cryptography.SHA1CryptoServiceProvider
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
 
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
 

@@ -124,6 +124,7 @@ Public Class TGUtilTests
         Assert.Equal(3.0, TGUtil.RoundUp(2.1, 2))
         Assert.Equal(2.0, TGUtil.RoundUp(2.0, 0))
         Assert.Equal(-3.0, TGUtil.RoundUp(-2.1, 0))
+        Assert.Equal(2.0, TGUtil.RoundUp(1.05, 0))
         Assert.Equal(2.34, TGUtil.TruncateMe(2.349, 2))
         Assert.Equal(-2.34, TGUtil.TruncateMe(-2.349, 2))
     End Sub
@@ -169,7 +170,8 @@ Public Class TGUtilTests
         ' Only the first eight characters of the key count.
         Assert.Equal("สวัสดี hello", TGUtil.Decrypt(secret, "key12345 and more"))
         Assert.NotEqual("สวัสดี hello", TGUtil.Decrypt(secret, "other123"))
-        Assert.Equal("", TGUtil.Encrypt("hello", "short"))
+        ' A key that gives no eight-byte DES key fails loudly instead of giving an empty ciphertext.
+        Assert.ThrowsAny(Of Exception)(Function() TGUtil.Encrypt("hello", "short"))
         Assert.Equal("", TGUtil.Decrypt("not base64!", "key12345"))
     End Sub
 
@@ -177,6 +179,9 @@ Public Class TGUtilTests
     Public Sub HashesAreLowercaseHex()
         Assert.Equal("900150983cd24fb0d6963f7d28e17f72", TGUtil.MD5Hash("abc"))
         Assert.Equal("a9993e364706816aba3e25717850c26c9cd0d89d", TGUtil.SHA1Hash("abc"))
+        ' Thai text is hashed as UTF-8, not as question marks.
+        Assert.Equal("d7c4437feb0fbc4911040a0dd26cfc25", TGUtil.MD5Hash("ก"))
+        Assert.Equal("022071a77727665021d39f9b9483c8e5e68752d7", TGUtil.SHA1Hash("ก"))
     End Sub
 
     <Fact>
