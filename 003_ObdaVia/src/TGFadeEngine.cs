@@ -38,6 +38,7 @@ namespace ObdaVia {
         if (!(components == null)) {
           components.Dispose();
         }
+        tmAnimate.Dispose();
       }
       base.Dispose(disposing);
     }
@@ -335,10 +336,10 @@ namespace ObdaVia {
             FadingInDelegate();
           }
           iCurrentOpacity = (float)(System.Math.Round(fForm.Opacity, 2));
-          // The end test is exact equality after rounding to two places. Opacity only lands on
-          // iEndOpacity if the start-to-end distance is a whole number of steps. For example, 0 to
-          // 1 in steps of 0.03 reaches 0.99 and then 1.0, where it matches.
-          if (iCurrentOpacity == iEndOpacity) {
+          // The fade ends on the first step that reaches or passes iEndOpacity, so an end that is
+          // not a whole number of steps away still stops it. For example, 0 to 0.5 in steps of
+          // 0.03 stops at 0.51.
+          if (iCurrentOpacity >= iEndOpacity) {
             tmAnimate.Stop();
             FadeInCompleteEventHandler FadeInCompleteDelegate = FadeInComplete;
             if ((FadeInCompleteDelegate != null)) {
@@ -353,9 +354,9 @@ namespace ObdaVia {
             FadingOutDelegate();
           }
           iCurrentOpacity = (float)(System.Math.Round(fForm.Opacity, 2));
-          // Fade-out ends when opacity comes back to StartOpacity, not to zero. With a start of
-          // 0.2, the form stops at 0.2 and is closed there if bCloseForm is set.
-          if (iCurrentOpacity == iStartOpacity) {
+          // Fade-out ends when opacity comes back to or below StartOpacity, not to zero. With a
+          // start of 0.2, the form stops at 0.2 and is closed there if bCloseForm is set.
+          if (iCurrentOpacity <= iStartOpacity) {
             tmAnimate.Stop();
             if (bCloseForm) {
               fForm.Close();
@@ -373,7 +374,7 @@ namespace ObdaVia {
             FadingInDelegate();
           }
           iCurrentOpacity = (float)(System.Math.Round(fnewForm.Opacity, 2));
-          if (iCurrentOpacity == iEndOpacity) {
+          if (iCurrentOpacity >= iEndOpacity) {
             tmAnimate.Stop();
             NewFormFadeInCompleteEventHandler NewFormFadeInCompleteDelegate = NewFormFadeInComplete;
             if ((NewFormFadeInCompleteDelegate != null)) {
@@ -388,7 +389,7 @@ namespace ObdaVia {
             FadingOutDelegate();
           }
           iCurrentOpacity = (float)(System.Math.Round(fnewForm.Opacity, 2));
-          if (iCurrentOpacity == iStartOpacity) {
+          if (iCurrentOpacity <= iStartOpacity) {
             tmAnimate.Stop();
             fnewForm.Hide();
             NewFormFadeOutCompleteEventHandler NewFormFadeOutCompleteDelegate = NewFormFadeOutComplete;
@@ -408,7 +409,7 @@ namespace ObdaVia {
           iCurrentOpacity1 = (float)(System.Math.Round(fFadeInForm.Opacity, 2));
           // Either condition ends the crossfade, so the form that reaches its limit first stops
           // both. Only the outgoing form is hidden.
-          if (iCurrentOpacity == iStartOpacity | iCurrentOpacity1 == iEndOpacity) {
+          if (iCurrentOpacity <= iStartOpacity | iCurrentOpacity1 >= iEndOpacity) {
             tmAnimate.Stop();
             fFadeOutForm.Hide();
             CrossFadeCompleteEventHandler CrossFadeCompleteDelegate = CrossFadeComplete;

@@ -18,6 +18,13 @@ namespace ObdaVia.Tests {
 				WinForms.RunUntil(() => complete);
 				Assert.Equal(100, ticks);
 				Assert.Equal(1.0, form.Opacity, 2);
+				// An end that is no whole number of steps away stops the fade at the first step past it.
+				engine.EndOpacity = 50;
+				engine.FadeIncrement = 0.03f;
+				complete = false;
+				engine.FadeIn();
+				WinForms.RunUntil(() => complete);
+				Assert.Equal(0.51, form.Opacity, 2);
 			}
 		}
 
@@ -33,6 +40,13 @@ namespace ObdaVia.Tests {
 			Assert.Equal(0.2, kept.Opacity, 2);
 			Assert.False(engine.Closed);
 			Assert.True(kept.Visible);
+			// The same holds for a start that is no whole number of steps below the opacity.
+			kept.Opacity = 1;
+			engine.FadeIncrement = 0.03f;
+			complete = false;
+			engine.Fadeout(false);
+			WinForms.RunUntil(() => complete);
+			Assert.Equal(0.19, kept.Opacity, 2);
 
 			Form closed = new Form();
 			closed.Show();
