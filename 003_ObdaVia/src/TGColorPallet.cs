@@ -190,7 +190,8 @@ namespace ObdaVia
             {
                 // Column 12 starts at 11 * 24 + 2 = 266 and ends at 286, and row 18 starts at 17 *
                 // 16 + 2 = 274 and ends at 286. Both fit inside 290.
-                g.FillRectangle(new SolidBrush(palletcolors[i].TG_color), 
+                using (SolidBrush brush = new SolidBrush(palletcolors[i].TG_color))
+                    g.FillRectangle(brush,
                     (palletcolors[i].TG_x - 1) * 24 + 2,
                     (palletcolors[i].TG_y - 1) * 16 + 2,
                     20,
@@ -217,7 +218,10 @@ namespace ObdaVia
                     (palletcolors[i].TG_y - 1) * 16 + 2,
                     19,
                     11);
+                pen.Dispose();
+                pen2.Dispose();
             }            
+            g.Dispose();
             e.Graphics.DrawImage(bitmap, 0, 0);
             bitmap.Dispose();
         }
@@ -260,12 +264,12 @@ namespace ObdaVia
         {
             for (int i = 1; i <= 216; i++)
             {
-                // The hit area is 20 wide and 16 tall with inclusive bounds, so it also covers the
-                // 4-pixel gap under each 12-pixel swatch.
+                // The hit area is 21 wide and 16 tall, so it also covers the 4-pixel gap under each
+                // 12-pixel swatch and ends where the next row's begins.
                 if ((palletcolors[i].TG_x - 1) * 24 + 2 <= e.X &
                 (palletcolors[i].TG_x - 1) * 24 + 2 + 20 >= e.X &
                 (palletcolors[i].TG_y - 1) * 16 + 2 <= e.Y &
-                (palletcolors[i].TG_y - 1) * 16 + 2 + 16 >= e.Y)
+                (palletcolors[i].TG_y - 1) * 16 + 2 + 16 > e.Y)
                 {
                     iSelected = i;
                     // The color is rebuilt from the hex name, which gives the same RGB as

@@ -241,7 +241,7 @@ public class TGImageEngine : System.ComponentModel.Component
 			new [] { 0f, -1, 0f, 0f, 0f },
 			new [] { 0f, 0f, -1, 0f, 0f },
 			new [] { 0f, 0f, 0f, 1f, 0f },
-			new [] { 0f, 0f, 0f, 0f, 1f }
+			new [] { 1f, 1f, 1f, 0f, 1f }
 		});
 		return colorMatrix;
 	}
@@ -298,6 +298,8 @@ public class TGImageEngine : System.ComponentModel.Component
             atts.SetColorMatrix(cMatrix);
             graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
             graph.Dispose();
+            curBitmap.Dispose();
+            atts.Dispose();
             // The edited CurrentImage is returned at the existing zoom factor, not at its own
             // size.
             result = this.Zoom(this.ZoomFactor);
@@ -336,6 +338,8 @@ public class TGImageEngine : System.ComponentModel.Component
                         atts.SetColorMatrix(cMatrix);
                         graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
                         graph.Dispose();
+                        curBitmap.Dispose();
+                        atts.Dispose();
                         functionReturnValue = Zoom(ZoomFactor);
                         RaiseEffectComplete();
                     }
@@ -363,6 +367,8 @@ public class TGImageEngine : System.ComponentModel.Component
                         atts.SetColorMatrix(cMatrix);
                         graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
                         graph.Dispose();
+                        curBitmap.Dispose();
+                        atts.Dispose();
                         functionReturnValue = Zoom(ZoomFactor);
                         RaiseEffectComplete();
                     }
@@ -390,6 +396,8 @@ public class TGImageEngine : System.ComponentModel.Component
                         atts.SetColorMatrix(cMatrix);
                         graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
                         graph.Dispose();
+                        curBitmap.Dispose();
+                        atts.Dispose();
                         functionReturnValue = Zoom(ZoomFactor);
                         RaiseEffectComplete();
                     }
@@ -599,7 +607,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 		// Ceiling rounds each dimension up so the rightmost and bottom glyph pixels are not cut
 		// off.
 		bTempImage = new Bitmap(Convert.ToInt32(Math.Round(Math.Ceiling(sfTextSize.Width))), Convert.ToInt32(Math.Round(Math.Ceiling(gMeasure.MeasureString(WatermarkText, WatermarkFont).Height))));
-		gMeasure = null;
+		gMeasure.Dispose();
 		gMeasure = System.Drawing.Graphics.FromImage(bTempImage);
 		// Without anti-aliasing, every pixel is either fully drawn or left transparent.
 		// AddWatermark's alpha > 0 test then picks exactly the glyph shape.
@@ -607,9 +615,9 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 		gMeasure.DrawString(WatermarkLabel, WatermarkFont, Brushes.Black, 0, 0);
 		CurrentImage = AddWatermark(OrigImage, bTempImage, Location);
 		RaiseWatermarkCompleted();
-		OrigImage = null;
-		bTempImage = null;
-		gMeasure = null;
+		gMeasure.Dispose();
+		OrigImage.Dispose();
+		bTempImage.Dispose();
 
 		return (Bitmap)this.Zoom(ZoomFactor);
 	}
@@ -629,8 +637,8 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 		Bitmap WatermarkImage = new Bitmap(WatermarkImageFileName);
 		CurrentImage = AddWatermark(OrigImage, WatermarkImage, Location);
 		RaiseWatermarkCompleted();
-		OrigImage = null;
-		WatermarkImage = null;
+		OrigImage.Dispose();
+		WatermarkImage.Dispose();
 
 		return (Bitmap)this.Zoom(ZoomFactor);
 	}
@@ -646,7 +654,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
             throw new System.Exception("The watermark must be smaller than the original image.");
         }
 
-        Bitmap TempImage = new Bitmap(OriginalImage.Clone() as Bitmap);
+        Bitmap TempImage = new Bitmap(OriginalImage);
 
         Graphics gDraw;
 
@@ -774,8 +782,8 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 
         WatermarkImage = null;
         OriginalImage = null;
-        BlurImage = null;
-        gDraw = null;
+        gDraw.Dispose();
+        BlurImage.Dispose();
 
         return TempImage;
     }

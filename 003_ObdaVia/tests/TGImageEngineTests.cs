@@ -25,11 +25,11 @@ namespace ObdaVia.Tests {
 		}
 
 		[Theory]
-		[InlineData(ImageMode.GrayScale, 124, 124, 124)]
-		[InlineData(ImageMode.Negative, 55, 155, 205)]
-		[InlineData(ImageMode.Sepia, 165, 147, 114)]
+		[InlineData(ImageMode.GrayScale, 118, 118, 118)]
+		[InlineData(ImageMode.Negative, 55, 155, 255)]
+		[InlineData(ImageMode.Sepia, 155, 138, 108)]
 		public void EachModeChangesThePixelsAndKeepsTheUndoCopy(ImageMode mode, int r, int g, int b) {
-			Color original = Color.FromArgb(200, 100, 50);
+			Color original = Color.FromArgb(200, 100, 0);
 			TGImageEngine engine = EngineWith(Filled(4, 4, original));
 			int completed = 0;
 			engine.EffectComplete += () => completed++;
