@@ -6,13 +6,13 @@ namespace QuataLia
     
     
     /// <summary>
-    /// Flag value 4112 marks the type as dispatchable (0x1000) and hidden (0x10). The interface is
-    /// reached only through IDispatch and is not shown to browsers of the type library.
+    /// Dispatchable and hidden: the interface is reached only through IDispatch and is not shown
+    /// to browsers of the type library.
     /// </summary>
-    [TypeLibType(4112)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FHidden)]
     [Guid("2F2D5FD6-4EF3-11D1-9CF8-0080C83F712F")]
     [ComImport()]
-    [InterfaceType(2)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DAX_UG
     {
         

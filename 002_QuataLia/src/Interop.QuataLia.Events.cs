@@ -12,7 +12,7 @@ namespace QuataLia
     [ComImport()]
     [GuidAttribute("2F2D5FD7-4EF3-11D1-9CF8-0080C83F712F")]
     [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibTypeAttribute(((short)(4096)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDispatchable)]
     public interface _DAX_UGEvents
     {
         
