@@ -157,7 +157,7 @@ namespace ObdaVia
         /// </summary>
         public int color_in_pallet(Color e) {
             for (int i = 1; i < 217; i++) {
-                if (palletcolors[i].TG_color.ToArgb().ToString() == e.ToArgb().ToString()) {
+                if (palletcolors[i].TG_color.ToArgb() == e.ToArgb()) {
                     return i;
                 }
             }

@@ -23,7 +23,7 @@ namespace ObdaVia {
       fFading = Fading.FadingIn;
       bCloseForm = false;
       iStartOpacityReturn = 0;
-      iEndopacityReturn = 100;
+      iEndOpacityReturn = 100;
       iEndOpacity = 1f;
       iStep = 0.01f;
       iSpeed = 1;
@@ -160,7 +160,7 @@ namespace ObdaVia {
       }
     }
 
-    private int iEndopacityReturn;
+    private int iEndOpacityReturn;
     private float iEndOpacity;
     /// <summary>
     /// EndOpacity
@@ -169,7 +169,7 @@ namespace ObdaVia {
     [Editor(typeof(integerbarPropertyEditor), typeof(UITypeEditor))]
     public int EndOpacity {
       get {
-        return iEndopacityReturn;
+        return iEndOpacityReturn;
       }
       set {
         if (value < 0) {
@@ -178,12 +178,12 @@ namespace ObdaVia {
         if (value > 100) {
           value = 100;
         }
-        iEndopacityReturn = value;
+        iEndOpacityReturn = value;
         float Opacity = value / 100f;
         iEndOpacity = (float)(System.Math.Round(Opacity, 2));
-        EndOpacityChangedEventHandler EndopacityChangedDelegate = EndOpacityChanged;
-        if ((EndopacityChangedDelegate != null)) {
-          EndopacityChangedDelegate();
+        EndOpacityChangedEventHandler EndOpacityChangedDelegate = EndOpacityChanged;
+        if ((EndOpacityChangedDelegate != null)) {
+          EndOpacityChangedDelegate();
         }
       }
     }
@@ -240,7 +240,7 @@ namespace ObdaVia {
     }
 
     private float iCurrentOpacity;
-    private float iCurrentOpacity1;
+    private float iCurrentFadeInOpacity;
     /// <summary>
     /// Closed
     /// </summary>
@@ -309,7 +309,6 @@ namespace ObdaVia {
     public void Crossfade(System.Windows.Forms.Form FadeOutForm, System.Windows.Forms.Form FadeInForm) {
       fFadeOutForm = FadeOutForm;
       fFadeInForm = FadeInForm;
-      fFadeOutForm = FadeOutForm;
       fFadeInForm.Opacity = iStartOpacity;
       // Manual placement with the outgoing form's location makes the incoming window appear
       // exactly over it.
@@ -406,10 +405,10 @@ namespace ObdaVia {
             CrossfadingDelegate();
           }
           iCurrentOpacity = (float)(System.Math.Round(fFadeOutForm.Opacity, 2));
-          iCurrentOpacity1 = (float)(System.Math.Round(fFadeInForm.Opacity, 2));
+          iCurrentFadeInOpacity = (float)(System.Math.Round(fFadeInForm.Opacity, 2));
           // Either condition ends the crossfade, so the form that reaches its limit first stops
           // both. Only the outgoing form is hidden.
-          if (iCurrentOpacity <= iStartOpacity | iCurrentOpacity1 >= iEndOpacity) {
+          if (iCurrentOpacity <= iStartOpacity | iCurrentFadeInOpacity >= iEndOpacity) {
             tmAnimate.Stop();
             fFadeOutForm.Hide();
             CrossFadeCompleteEventHandler CrossFadeCompleteDelegate = CrossFadeComplete;

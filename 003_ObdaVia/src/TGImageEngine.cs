@@ -1,8 +1,6 @@
 using System;
 using System.Drawing;
 using System.Windows.Forms;
-using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System.Drawing.Imaging;
 using System.Drawing.Text;
 
@@ -64,46 +62,24 @@ public class TGImageEngine : System.ComponentModel.Component
 		components = new System.ComponentModel.Container();
 	}
     public delegate void WatermarkCompletedEventHandler();
-    private WatermarkCompletedEventHandler WatermarkCompletedEvent;
-    public event WatermarkCompletedEventHandler WatermarkCompleted
-    {
-        add
-        {
-            this.WatermarkCompletedEvent = (WatermarkCompletedEventHandler) Delegate.Combine(this.WatermarkCompletedEvent, value);
-        }
-        remove
-        {
-            this.WatermarkCompletedEvent = (WatermarkCompletedEventHandler) Delegate.Remove(this.WatermarkCompletedEvent, value);
-        }
-    }
+    public event WatermarkCompletedEventHandler WatermarkCompleted;
     public delegate void EffectCompleteEventHandler();
-    private EffectCompleteEventHandler EffectCompleteEvent;
-    public event EffectCompleteEventHandler EffectComplete
-    {
-        add
-        {
-            this.EffectCompleteEvent = (EffectCompleteEventHandler) Delegate.Combine(this.EffectCompleteEvent, value);
-        }
-        remove
-        {
-            this.EffectCompleteEvent = (EffectCompleteEventHandler) Delegate.Remove(this.EffectCompleteEvent, value);
-        }
-    }
+    public event EffectCompleteEventHandler EffectComplete;
 
 
     private void RaiseEffectComplete()
     {
-        if (EffectCompleteEvent != null)
+        if (EffectComplete != null)
         {
-            EffectCompleteEvent();
+            EffectComplete();
         }
     }
 
     private void RaiseWatermarkCompleted()
     {
-        if (WatermarkCompletedEvent != null)
+        if (WatermarkCompleted != null)
         {
-            WatermarkCompletedEvent();
+            WatermarkCompleted();
         }
     }
 
@@ -204,17 +180,20 @@ public class TGImageEngine : System.ComponentModel.Component
         {
             return this.iBrightness;
         }
-    }     public ColorMatrix TranslateImageColorMatrix(float red, float green, float blue, float alpha = 0f)     {
-		float b = red / 255.0f;
-        float c = green / 255.0f;
-		float d = blue / 255.0f;
-		float e = alpha / 255.0f;
+    }
+
+    public ColorMatrix TranslateImageColorMatrix(float red, float green, float blue, float alpha = 0f)
+    {
+		float redOffset = red / 255.0f;
+        float greenOffset = green / 255.0f;
+		float blueOffset = blue / 255.0f;
+		float alphaOffset = alpha / 255.0f;
         ColorMatrix colorMatrix = new ColorMatrix(new float[][] {
 			new float[] {  1,  0f, 0f,  0f, 0 },
 			new float[] { 0f,   1, 0f,  0f,  0 },
 			new float[] { 0f,  0f, 1f,  0f,  0 },
 			new float[] { 0f,  0f, 0f,  1f, 0 },
-			new float[] {   b,    c,    d, e, 1}
+			new float[] { redOffset, greenOffset, blueOffset, alphaOffset, 1 }
 		});
 		return colorMatrix;
     }
@@ -453,37 +432,30 @@ public Image ZoomOut(double Value)
 /// </summary>
 public Image SetImage(Size ContainerSize)
 {
-    Image functionReturnValue;
     // The non-short-circuit | evaluates both sides. Either dimension alone triggers the branch.
     if (CurrentImage.Width / 2d > ContainerSize.Width | CurrentImage.Height / 2d > ContainerSize.Height)
     {
-        functionReturnValue = Zoom(0.25);
-        return functionReturnValue;
+        return Zoom(0.25);
     }
     else if (CurrentImage.Width > ContainerSize.Width | CurrentImage.Height > ContainerSize.Height)
     {
-        functionReturnValue = Zoom(0.5);
-        return functionReturnValue;
+        return Zoom(0.5);
     }
     else if (checked(CurrentImage.Width * 2) < ContainerSize.Width & checked(CurrentImage.Height * 2) < ContainerSize.Height)
     {
-        functionReturnValue = Zoom(2);
-        return functionReturnValue;
+        return Zoom(2);
     }
     else if (checked(CurrentImage.Width * 2) > ContainerSize.Width & checked(CurrentImage.Height * 2) > ContainerSize.Height)
     {
-        functionReturnValue = Zoom(1);
-        return functionReturnValue;
+        return Zoom(1);
     }
     else if (CurrentImage.Width * 1.5 < ContainerSize.Width & checked(CurrentImage.Height * 2) < ContainerSize.Height)
     {
-        functionReturnValue = Zoom(1.5);
-        return functionReturnValue;
+        return Zoom(1.5);
     }
     else
     {
-        functionReturnValue = Zoom(1);
-        return functionReturnValue;
+        return Zoom(1);
     }
 }
 #endregion
@@ -588,7 +560,7 @@ private string sWatermarkFileName;
 /// </summary>
 private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, wWatermarkLocation Location)
 	{
-        if (Operators.CompareString(WatermarkLabel, "", false) == 0)
+        if (string.IsNullOrEmpty(WatermarkLabel))
         {
             return null;
         }
@@ -606,7 +578,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 		SizeF sfTextSize = gMeasure.MeasureString(WatermarkText, WatermarkFont);
 		// Ceiling rounds each dimension up so the rightmost and bottom glyph pixels are not cut
 		// off.
-		bTempImage = new Bitmap(Convert.ToInt32(Math.Round(Math.Ceiling(sfTextSize.Width))), Convert.ToInt32(Math.Round(Math.Ceiling(gMeasure.MeasureString(WatermarkText, WatermarkFont).Height))));
+		bTempImage = new Bitmap(Convert.ToInt32(Math.Ceiling(sfTextSize.Width)), Convert.ToInt32(Math.Ceiling(gMeasure.MeasureString(WatermarkText, WatermarkFont).Height)));
 		gMeasure.Dispose();
 		gMeasure = System.Drawing.Graphics.FromImage(bTempImage);
 		// Without anti-aliasing, every pixel is either fully drawn or left transparent.
@@ -696,7 +668,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 
             case wWatermarkLocation.TopRight:
                 {
-                    intXStart = Math.Max((int)(TempImage.Width - intWidth), 0);
+                    intXStart = Math.Max(TempImage.Width - intWidth, 0);
                     intYStart = 0;
                     break;
                 }
@@ -717,7 +689,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
 
             case wWatermarkLocation.MiddleRight:
                 {
-                    intXStart = Math.Max((int)(TempImage.Width - intWidth), 0);
+                    intXStart = Math.Max(TempImage.Width - intWidth, 0);
                     intYStart = Math.Max(Convert.ToInt32(Math.Round(TempImage.Height / 2d - intHeight / 2d)), 0);
                     break;
                 }
@@ -725,29 +697,29 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
             case wWatermarkLocation.BottomLeft:
                 {
                     intXStart = 0;
-                    intYStart = Math.Max((int)(TempImage.Height - intHeight), 0);
+                    intYStart = Math.Max(TempImage.Height - intHeight, 0);
                     break;
                 }
 
             case wWatermarkLocation.BottomCenter:
                 {
                     intXStart = Math.Max(Convert.ToInt32(Math.Round(TempImage.Width / 2d - intWidth / 2d)), 0);
-                    intYStart = Math.Max((int)(TempImage.Height - intHeight), 0);
+                    intYStart = Math.Max(TempImage.Height - intHeight, 0);
                     break;
                 }
 
             case wWatermarkLocation.BottomRight:
                 {
-                    intXStart = Math.Max((int)(TempImage.Width - intWidth), 0);
-                    intYStart = Math.Max((int)(TempImage.Height - intHeight), 0);
+                    intXStart = Math.Max(TempImage.Width - intWidth, 0);
+                    intYStart = Math.Max(TempImage.Height - intHeight, 0);
                     break;
                 }
         }
 
         // Every start point is moved one pixel up and left, floored at 0. Because the watermark is
         // no larger than the picture, start + size - 1 stays within bounds.
-        intXStart = Math.Max((int)(intXStart - 1), 0);
-        intYStart = Math.Max((int)(intYStart - 1), 0);
+        intXStart = Math.Max(intXStart - 1, 0);
+        intYStart = Math.Max(intYStart - 1, 0);
 
         gDraw.DrawImage(WatermarkImage, intXStart, intYStart);
 
@@ -763,7 +735,7 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
                     tempColor = TempImage.GetPixel(intCounterWidth, intCounterHeight);
                     // The picture's own alpha is kept so that transparency is not changed by the
                     // watermark.
-                    Alpha = (int)(tempColor.A);
+                    Alpha = tempColor.A;
                     // A black watermark pixel (brightness 0) scales colours to 0.75, and a white
                     // one (brightness 1) leaves them at 1.0. For example, red 200 under black text
                     // becomes 150. The result never exceeds the input, so FromArgb stays in range.
@@ -771,9 +743,9 @@ private Bitmap ExecuteTextWatermark(string WatermarkLabel, Font WatermarkFont, w
                     Red = tempColor.R;
                     Blue = tempColor.B;
                     Green = tempColor.G;
-                    Red = Convert.ToInt32(Math.Round((double)(Red * Strength)));
-                    Green = Convert.ToInt32(Math.Round((double)(Green * Strength)));
-                    Blue = Convert.ToInt32(Math.Round((double)(Blue * Strength)));
+                    Red = Convert.ToInt32(Math.Round(Red * Strength));
+                    Green = Convert.ToInt32(Math.Round(Green * Strength));
+                    Blue = Convert.ToInt32(Math.Round(Blue * Strength));
                     tempColor = Color.FromArgb(Alpha, Red, Green, Blue);
                     TempImage.SetPixel(intCounterWidth, intCounterHeight, tempColor);
                 }

@@ -2,14 +2,12 @@ namespace ObdaVia
 {
 	using System;
 	using System.Windows.Forms;
-	using Microsoft.VisualBasic.CompilerServices;
 	public class alphabarPropertyEditor : PropertyEditorBase
 	{
 		public alphabarPropertyEditor()
 		{
 		}
 
-		[System.Runtime.CompilerServices.AccessedThroughProperty("myControl")]
 		private AlphaBar _myControl = null;
 
 		private AlphaBar myControl
@@ -19,12 +17,11 @@ namespace ObdaVia
 				return this._myControl;
 			}
 
-			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
 				// Unhooking the previous control before hooking the new one keeps each AlphaBar
 				// wired to one handler, so a replaced bar cannot close the drop-down.
-				EventHandler handler = this.myForm_VisibleChanged;
+				EventHandler handler = this.myControl_VisibleChanged;
 				if (this._myControl != null)
 				{
 					this._myControl.VisibleChanged -= handler;
@@ -45,8 +42,8 @@ namespace ObdaVia
 			// Maximum must be set before Value, because TrackBar throws
 			// ArgumentOutOfRangeException for a value above its current Maximum, such as 150.
 			this.myControl.TrackBar1.Maximum = 175;
-			this.myControl.TrackBar1.Value = Conversions.ToInteger(CurrentValue);
-			this.myControl.lbl1.Text = Conversions.ToString(this.myControl.TrackBar1.Value);
+			this.myControl.TrackBar1.Value = Convert.ToInt32(CurrentValue);
+			this.myControl.lbl1.Text = this.myControl.TrackBar1.Value.ToString();
 			return this.myControl;
 		}
 
@@ -68,7 +65,7 @@ namespace ObdaVia
 
 		}
 
-		private void myForm_VisibleChanged(object sender, EventArgs e)
+		private void myControl_VisibleChanged(object sender, EventArgs e)
 		{
 			// Only hiding the bar ends the drop-down; becoming visible again is ignored.
 			if (!this.myControl.Visible)

@@ -51,7 +51,7 @@ namespace ObdaVia {
 				return _myControl;
 			}
 			set {
-				EventHandler visibleEventHandler = new EventHandler(myForm_VisibleChanged);
+				EventHandler visibleEventHandler = new EventHandler(myControl_VisibleChanged);
 				if (_myControl != null) {
 					_myControl.VisibleChanged -= visibleEventHandler;
 				}
@@ -65,7 +65,7 @@ namespace ObdaVia {
 		/// <summary>
 		/// Hiding the bar ends the edit by closing the drop-down window.
 		/// </summary>
-		private void myForm_VisibleChanged(object sender, System.EventArgs e) {
+		private void myControl_VisibleChanged(object sender, System.EventArgs e) {
 			if (myControl.Visible == false) {
 				CloseDropDownWindow();
 			}
