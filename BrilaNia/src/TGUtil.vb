@@ -504,10 +504,10 @@ Public Class TGUtil
         Dim lVal As Integer = 0
         Dim lPos As Integer = 0
         Dim i As Integer = 0
-        Dim aNumber() As String = New [String](10) {}
-        Dim aDecimal() As String = New [String](10) {}
-        Dim aDecStr() As String = New [String](5) {}
-        Dim aBath() As String = New [String](20) {}
+        Dim aNumber() As String = New String(10) {}
+        Dim aDecimal() As String = New String(10) {}
+        Dim aDecStr() As String = New String(5) {}
+        Dim aBath() As String = New String(20) {}
 
 
         Try
@@ -544,7 +544,7 @@ Public Class TGUtil
             aDecStr(4) = "ถ้วน"
 
             For i = 1 To lIntLen
-                lVal = Int(CInt(Mid(lAmt, i, 1)))
+                lVal = CInt(Mid(lAmt, i, 1))
                 If lVal = 0 Then
                     aBath(i) = ""
                     If lIntLen - i + 1 = 7 Then
@@ -593,7 +593,7 @@ Public Class TGUtil
             lAmt = Mid(lAmt, lIntLen + 2, 2)
             lIntLen = Len(lAmt)
             For i = 1 To lIntLen
-                lVal = Int(CInt(Mid(lAmt, i, 1)))
+                lVal = CInt(Mid(lAmt, i, 1))
                 If lVal = 0 Then
                     aBath(i + 10) = ""
                 Else
@@ -643,11 +643,11 @@ Public Class TGUtil
         Dim lPos As Integer = 0
         Dim i As Integer = 0
         Dim lTemp As String = ""
-        Dim aNumber() As String = New [String](30) {}
-        Dim aDecimal() As String = New [String](10) {}
-        Dim aDecStr() As String = New [String](5) {}
-        Dim aBath() As String = New [String](20) {}
-        Dim aBath2() As String = New [String](5) {}
+        Dim aNumber() As String = New String(30) {}
+        Dim aDecimal() As String = New String(10) {}
+        Dim aDecStr() As String = New String(5) {}
+        Dim aBath() As String = New String(20) {}
+        Dim aBath2() As String = New String(5) {}
 
 
 
@@ -703,7 +703,7 @@ Public Class TGUtil
             i = 1
 
             While i <= lIntLen
-                lVal = Int(CInt(Mid(lAmt, i, 1)))
+                lVal = CInt(Mid(lAmt, i, 1))
                 lPos = (lIntLen - i + 1) Mod 3 'ตำแหน่งเลขหลัก
                 If lPos = 1 AndAlso lVal <> 0 Then
                     aBath(i) = aNumber(lVal)
@@ -726,14 +726,14 @@ Public Class TGUtil
                 End If
 
                 If lPos = 2 Then
-                    lVal = Int(CInt(Mid(lAmt, i, 2)))
+                    lVal = CInt(Mid(lAmt, i, 2))
                     If lVal <> 0 Then
                         If lVal < 20 Then
                             aBath(i) = aNumber(lVal)
                         Else
                             lPos = Fix(lVal / 10)
                             aBath(i) = aNumber(20 + lPos)
-                            lVal = Int(CInt(Mid(lAmt, i + 1, 1)))
+                            lVal = CInt(Mid(lAmt, i + 1, 1))
                             If lVal <> 0 Then aBath(i) = aBath(i) & aNumber(lVal)
 
                         End If
@@ -857,9 +857,7 @@ Public Class TGUtil
             strResult &= b.ToString("x2")
         Next
 
-        Dim result As String = strResult
-
-        Return result
+        Return strResult
 
     End Function
 
@@ -875,9 +873,7 @@ Public Class TGUtil
             strResult &= b.ToString("x2")
         Next
 
-        Dim result As String = strResult
-
-        Return result
+        Return strResult
 
     End Function
 
