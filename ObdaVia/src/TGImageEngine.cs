@@ -298,104 +298,23 @@ public class TGImageEngine : System.ComponentModel.Component
     /// </summary>
     public Image EffectImage(ImageMode Mode)
     {
-        Image functionReturnValue;
+        ColorMatrix cMatrix;
         switch (Mode)
         {
             case ImageMode.GrayScale:
-                {
-                    this.UndoImage = CurrentImage.Clone() as Image;
-                    try
-                    {
-                        Bitmap curBitmap = new Bitmap(CurrentImage);
-                        ColorMatrix cMatrix;
-                        Graphics graph;
-                        ImageAttributes atts;
-                        Rectangle rc = new Rectangle(0, 0, CurrentImage.Width, CurrentImage.Height);
-                        graph = System.Drawing.Graphics.FromImage(CurrentImage);
-                        atts = new ImageAttributes();
-                        cMatrix = GrayscaleColorMatrix();
-                        atts.SetColorMatrix(cMatrix);
-                        graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
-                        graph.Dispose();
-                        curBitmap.Dispose();
-                        atts.Dispose();
-                        functionReturnValue = Zoom(ZoomFactor);
-                        RaiseEffectComplete();
-                    }
-                    catch (System.Exception)
-                    {
-                        functionReturnValue = this.UndoImage;
-                    }
-
-                    break;
-                }
-
+                cMatrix = GrayscaleColorMatrix();
+                break;
             case ImageMode.Negative:
-                {
-                    this.UndoImage = CurrentImage.Clone() as Image;
-                    try
-                    {
-                        Bitmap curBitmap = new Bitmap(CurrentImage);
-                        ColorMatrix cMatrix;
-                        Graphics graph;
-                        ImageAttributes atts;
-                        Rectangle rc = new Rectangle(0, 0, CurrentImage.Width, CurrentImage.Height);
-                        graph = System.Drawing.Graphics.FromImage(CurrentImage);
-                        atts = new ImageAttributes();
-                        cMatrix = NegativeColorMatrix();
-                        atts.SetColorMatrix(cMatrix);
-                        graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
-                        graph.Dispose();
-                        curBitmap.Dispose();
-                        atts.Dispose();
-                        functionReturnValue = Zoom(ZoomFactor);
-                        RaiseEffectComplete();
-                    }
-                    catch (System.Exception)
-                    {
-                        functionReturnValue = this.UndoImage;
-                    }
-
-                    break;
-                }
-
+                cMatrix = NegativeColorMatrix();
+                break;
             case ImageMode.Sepia:
-                {
-                    this.UndoImage = CurrentImage.Clone() as Image;
-                    try
-                    {
-                        Bitmap curBitmap = new Bitmap(CurrentImage);
-                        ColorMatrix cMatrix;
-                        Graphics graph;
-                        ImageAttributes atts;
-                        Rectangle rc = new Rectangle(0, 0, CurrentImage.Width, CurrentImage.Height);
-                        graph = System.Drawing.Graphics.FromImage(CurrentImage);
-                        atts = new ImageAttributes();
-                        cMatrix = SepiaColorMatrix();
-                        atts.SetColorMatrix(cMatrix);
-                        graph.DrawImage(curBitmap, rc, 0, 0, CurrentImage.Width, CurrentImage.Height, GraphicsUnit.Pixel, atts);
-                        graph.Dispose();
-                        curBitmap.Dispose();
-                        atts.Dispose();
-                        functionReturnValue = Zoom(ZoomFactor);
-                        RaiseEffectComplete();
-                    }
-                    catch (System.Exception)
-                    {
-                        functionReturnValue = this.UndoImage;
-                    }
-
-                    break;
-                }
-
+                cMatrix = SepiaColorMatrix();
+                break;
             default:
-                {
-                    // An unhandled mode leaves both CurrentImage and UndoImage unchanged.
-                    return null;
-                }
+                // An unhandled mode leaves both CurrentImage and UndoImage unchanged.
+                return null;
         }
-
-    return functionReturnValue;
+        return EffectImage(cMatrix);
     }
 #endregion
 
